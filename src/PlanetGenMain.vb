@@ -242,6 +242,7 @@ Partial Public Class PlanetGenMain
     End Sub
 
     Private Sub PlanetMassHScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles PlanetMassHScrollBar.Scroll
+        PlanetMassHScrollBar.Value = e.NewValue
         ' The mass is continuous across the two pieces: 500 gives 1 and 1000 gives 4. A scroll
         ' bar's reachable top is Maximum - LargeChange + 1 = 2000, which gives 4 + 25^2.6, about
         ' 4320.
@@ -257,6 +258,7 @@ Partial Public Class PlanetGenMain
     End Sub
 
     Private Sub PlanetSMAHScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles PlanetSMAHScrollBar.Scroll
+        PlanetSMAHScrollBar.Value = e.NewValue
         If PlanetSMAHScrollBar.Value < 1000 Then
             PlanetOrbit = (PlanetSMAHScrollBar.Value / 500) ^ 2
         Else
@@ -268,6 +270,7 @@ Partial Public Class PlanetGenMain
     End Sub
 
     Private Sub PlanetDensityHScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles PlanetDensityHScrollBar.Scroll
+        PlanetDensityHScrollBar.Value = e.NewValue
         ' The reachable range of 100 to 2000 maps to a density of 0.1 to 2.0, and the default of
         ' 800 maps to 0.800.
         PlanetDensity = PlanetDensityHScrollBar.Value / 1000
@@ -276,12 +279,14 @@ Partial Public Class PlanetGenMain
     End Sub
 
     Private Sub PlanetAlbedoHScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles PlanetAlbedoHScrollBar.Scroll
+        PlanetAlbedoHScrollBar.Value = e.NewValue
         PlanetAlbedo = PlanetAlbedoHScrollBar.Value / 1000
         PlanetAlbedoTextBox.Text = Str(PlanetAlbedo)
         Generate()
     End Sub
 
     Private Sub StarAgeHScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles StarAgeHScrollBar.Scroll
+        StarAgeHScrollBar.Value = e.NewValue
         Generate()
     End Sub
 End Class
