@@ -23,19 +23,19 @@ Partial Public Class PlanetGenMain
     Dim PlanetAlbedo As Single
     Dim BaseTemp As Double
     Dim PlanetClass As String
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Title.Click
+    Private Sub Title_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Title.Click
 
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFileExit.Click
+    Private Sub MenuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFileExit.Click
         End
     End Sub
 
-    Private Sub Label1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Star1TypeLabel.Click
+    Private Sub Star1TypeLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Star1TypeLabel.Click
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BinaryCheckBox.CheckedChanged
+    Private Sub BinaryCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BinaryCheckBox.CheckedChanged
         If BinaryCheckBox.CheckState = 0 Then
             Me.Star2TypeLabel.Visible = False
             Me.Star2TypeTextBox.Visible = False
@@ -64,52 +64,52 @@ Partial Public Class PlanetGenMain
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetGravityTextBox.TextChanged
+    Private Sub PlanetGravityTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetGravityTextBox.TextChanged
 
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetMassLabel.Click
+    Private Sub PlanetMassLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetMassLabel.Click
 
     End Sub
 
-    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetRadiusLabel.Click
+    Private Sub PlanetRadiusLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetRadiusLabel.Click
 
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetDensityLabel.Click
+    Private Sub PlanetDensityLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetDensityLabel.Click
 
     End Sub
 
-    Private Sub Label1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetGravityLabel.Click
+    Private Sub PlanetGravityLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetGravityLabel.Click
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetRadiusTextBox.TextChanged
+    Private Sub PlanetRadiusTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetRadiusTextBox.TextChanged
 
     End Sub
 
 
-    Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetClassTextBox.TextChanged
+    Private Sub PlanetClassTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetClassTextBox.TextChanged
 
     End Sub
 
-    Private Sub Label1_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetClassLabel.Click
+    Private Sub PlanetClassLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetClassLabel.Click
 
     End Sub
 
-    Private Sub Label3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetEccLabel.Click
+    Private Sub PlanetEccLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetEccLabel.Click
 
     End Sub
 
-    Private Sub Label3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetDayLabel.Click
+    Private Sub PlanetDayLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetDayLabel.Click
 
     End Sub
 
-    Private Sub Label2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetObliquityLabel.Click
+    Private Sub PlanetObliquityLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetObliquityLabel.Click
 
     End Sub
 
-    Private Sub Label1_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetAlbedoLabel.Click
+    Private Sub PlanetAlbedoLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlanetAlbedoLabel.Click
 
     End Sub
     ''' <summary>
