@@ -36,7 +36,7 @@ Partial Public Class PlanetGenMain
     End Sub
 
     Private Sub BinaryCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BinaryCheckBox.CheckedChanged
-        If BinaryCheckBox.CheckState = 0 Then
+        If BinaryCheckBox.CheckState = CheckState.Unchecked Then
             Me.Star2TypeLabel.Visible = False
             Me.Star2TypeTextBox.Visible = False
             Me.Star2MassLabel.Visible = False
